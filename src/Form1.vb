@@ -44,9 +44,14 @@ Class Form1
             Exit Sub
         End If
 
+        ' Without the floating frame, the folder name is read from after "browse.aspx/" below.
+        If CheckBox1.Checked = False And InStr(url.Text, "browse.aspx/", CompareMethod.Text) = 0 Then
+            MsgBox("Para insertar el enlace sin marco flotante, la dirección web debe ser la de una carpeta compartida de Windows Live SkyDrive, con ""browse.aspx/"" en la dirección")
+            Exit Sub
+        End If
+
         ' Setting DialogResult closes the modal dialog once this handler returns. Content is
-        ' assigned below, before that happens. If the split below throws, DialogResult is already
-        ' OK.
+        ' assigned below, before that happens.
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
         'Se obtiene la información para publicar.
@@ -86,8 +91,8 @@ Class Form1
             content_url = url.Text
             ' Takes the first path segment after "browse.aspx/" as the folder name, matched
             ' case-insensitively. For example, ".../browse.aspx/Docs/Fotos" gives "Docs". An
-            ' address without "browse.aspx/" splits into a single element, so index 1 throws. An
-            ' address ending right after "browse.aspx/" yields an empty name.
+            ' address without "browse.aspx/" was stopped above. An address ending right after
+            ' "browse.aspx/" yields an empty name.
             content_url = Split(content_url, "browse.aspx/", -1, CompareMethod.Text)(1)
             content_url = Split(content_url, "/", -1, CompareMethod.Text)(0)
 

@@ -92,6 +92,25 @@ Public Class PluginTests
         Assert.StartsWith("<div ", content)
         Assert.Contains("href=""" & Folder & """", content)
         Assert.Contains(">Docs</a>", content)
+
+        ' An address with no "browse.aspx/" has no folder name: a message, and the dialog stays open.
+        Dim message As String = Nothing
+        Dim openAfterMessage As Boolean
+        result = Insert(Sub(f)
+                            Find(Of TextBox)(f, "url").Text = "https://skydrive.live.com/"
+                            Find(Of CheckBox)(f, "CheckBox1").Checked = False
+                            WhenOpen(f.ProductName, Sub(box)
+                                                        message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                                        box.Close()
+                                                    End Sub)
+                            Find(Of Button)(f, "Button1").PerformClick()
+                            openAfterMessage = f.Visible AndAlso f.DialogResult = DialogResult.None
+                            Find(Of Button)(f, "Button2").PerformClick()
+                        End Sub, content)
+
+        Assert.StartsWith("Para insertar el enlace sin marco flotante", message)
+        Assert.True(openAfterMessage)
+        Assert.Equal(DialogResult.Cancel, result)
     End Sub
 
     <Fact>
