@@ -40,6 +40,19 @@ Public Class PluginTests
         Return CType(owner.Controls.Find(name, True).Single(), T)
     End Function
 
+    ''' <summary>Clicks Insert on Form1 and gives back the text of the message box that it opens, closing the box.</summary>
+    Private Function ClickInsertForMessage(ByVal owner As Form) As String
+        Dim message As String = Nothing
+        ' The message box is modal too, titled with the plug-in's product name: read it and close it from another tick.
+        WhenOpen(owner.ProductName, Sub(box)
+                                        ' Mono's message box draws its text and keeps it in a private field.
+                                        message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
+                                        box.Close()
+                                    End Sub)
+        Find(Of Button)(owner, "Button1").PerformClick()
+        Return message
+    End Function
+
     ''' <summary>Raises LinkClicked through the LinkLabel itself, so Form1's own handler runs.</summary>
     Private Shared Sub ClickLink(ByVal link As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
@@ -99,11 +112,7 @@ Public Class PluginTests
         result = Insert(Sub(f)
                             Find(Of TextBox)(f, "url").Text = "https://skydrive.live.com/"
                             Find(Of CheckBox)(f, "CheckBox1").Checked = False
-                            WhenOpen(f.ProductName, Sub(box)
-                                                        message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
-                                                        box.Close()
-                                                    End Sub)
-                            Find(Of Button)(f, "Button1").PerformClick()
+                            message = ClickInsertForMessage(f)
                             openAfterMessage = f.Visible AndAlso f.DialogResult = DialogResult.None
                             Find(Of Button)(f, "Button2").PerformClick()
                         End Sub, content)
@@ -124,13 +133,7 @@ Public Class PluginTests
                                 Find(Of TextBox)(f, "url").Text = Folder
                                 enabledAfter = insertButton.Enabled
                                 Find(Of TextBox)(f, "url").Text = ""
-                                ' The message box is modal too, titled with the plug-in's product name: read it and close it from another tick.
-                                WhenOpen(f.ProductName, Sub(box)
-                                                            ' Mono's message box draws its text and keeps it in a private field.
-                                                            message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box))
-                                                            box.Close()
-                                                        End Sub)
-                                insertButton.PerformClick()
+                                message = ClickInsertForMessage(f)
                                 openAfterMessage = f.Visible AndAlso f.DialogResult = DialogResult.None
                                 Find(Of Button)(f, "Button2").PerformClick()
                             End Sub, content)
