@@ -9,8 +9,8 @@ Class Form1
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
         ' Using disposes the about window after its modal ShowDialog returns.
-        Using insert As New Form2()
-            insert.ShowDialog()
+        Using about As New Form2()
+            about.ShowDialog()
         End Using
     End Sub
 
@@ -208,8 +208,8 @@ Class Form1
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         ' Same pattern for the help window on the floating frame option.
-        Using insert As New Form3()
-            insert.ShowDialog()
+        Using help As New Form3()
+            help.ShowDialog()
         End Using
     End Sub
 End Class
