@@ -87,14 +87,14 @@ Class Form1
 
         Else
             'Div.
-            Dim content_url As String
-            content_url = url.Text
+            Dim folder_name As String
+            folder_name = url.Text
             ' Takes the first path segment after "browse.aspx/" as the folder name, matched
             ' case-insensitively. For example, ".../browse.aspx/Docs/Fotos" gives "Docs". An
             ' address without "browse.aspx/" was stopped above. An address ending right after
             ' "browse.aspx/" yields an empty name.
-            content_url = Split(content_url, "browse.aspx/", -1, CompareMethod.Text)(1)
-            content_url = Split(content_url, "/", -1, CompareMethod.Text)(0)
+            folder_name = Split(folder_name, "browse.aspx/", -1, CompareMethod.Text)(1)
+            folder_name = Split(folder_name, "/", -1, CompareMethod.Text)(0)
 
             ' In the div layouts, {0} is the address exactly as typed and {1} is the folder name
             ' from above. Layouts 2 and 3 add a trailing "/" to every href; layout 1 does not.
@@ -118,7 +118,7 @@ Class Form1
                     " 1.18em; padding-top: 2px"">Folder</span> </span></a><a class=""skyd_embd_dlnk"" title="""" style=""font-s" & _
                     "ize: 0.75em; left: 67px; overflow: hidden; width: 167px; color: #0066a7; margin-right: 5px; white" & _
                     "-space: nowrap; position: absolute; top: 21px; text-overflow: ellipsis; text-wrap: suppress"" href=""" & _
-                    "{0}"" target=""_top"">{1}</a> </span></div>", url.Text, content_url)
+                    "{0}"" target=""_top"">{1}</a> </span></div>", url.Text, folder_name)
 
             ElseIf type2.Checked = True Then
                 'Diseño 2.
@@ -137,7 +137,7 @@ Class Form1
                     "kyd_embd_dlnk"" title="""" style=""display: block; font-size: 0.8em; overflow: hidden; width: 84px;" & _
                     " color: #0066a7; padding-top: 2px; font-family: verdana,arial,sans-serif; position: relative; heigh" & _
                     "t: 2.5em; word-wrap: break-word"" href=""{0}/"" target=""_top"">{1}</a> </td></tr></tbody></table></span" & _
-                    "></div>", url.Text, content_url)
+                    "></div>", url.Text, folder_name)
 
             Else
                 'Diseño 3.
@@ -160,7 +160,7 @@ Class Form1
                     "/ec_jewel.png""></a> <a title="""" style=""z-index: 2; left: 3px; margin-bottom: -8px; bottom: 50%; positi" & _
                     "on: absolute"" href=""{0}/"" target=""_top""><img style=""border-right: 0px; border-top: 0px; bord" & _
                     "er-left: 0px; width: 16px; border-bottom: 0px; height: 16px"" alt="""" src=""http://sc.services.skydr" & _
-                    "ive.live.com/images/icons/Tiny/folder.png""></a></td></tr></tbody></table></span></div>", url.Text, content_url)
+                    "ive.live.com/images/icons/Tiny/folder.png""></a></td></tr></tbody></table></span></div>", url.Text, folder_name)
             End If
         End If
     End Sub
